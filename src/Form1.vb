@@ -21,7 +21,7 @@ Public Class Form1
     ''' Fires when the pointer moves off the path onto the background; a hidden Button1 means a run
     ''' is active.
     ''' </summary>
-    Private Sub Form1_MouseEnter(sender As Object, e As EventArgs) Handles livello1.MouseEnter
+    Private Sub livello1_MouseEnter(sender As Object, e As EventArgs) Handles livello1.MouseEnter
         'una volta che tocco le pareti esterne si genera questa funzione.
 
 
